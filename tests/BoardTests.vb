@@ -6,6 +6,7 @@ Public Class BoardTests
     <Fact>
     Sub TheProgramShowsTheBoardAndQuitGameEndsIt()
         Dim shown As Boolean
+        Dim answered As Form = Nothing
         Dim program As New Thread(
             Sub()
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
@@ -14,7 +15,13 @@ Public Class BoardTests
                         timer.Stop()
                         Dim board = Jeopardy_2._0.My.MyProject.Forms.Form1
                         shown = board.Visible AndAlso board Is Jeopardy_2._0.My.MyProject.Application.ApplicationContext.MainForm
-                        board.Button1.PerformClick()
+                        board.BeginInvoke(New Action(
+                            Sub()
+                                ClickLink(board.LinkLabel2)
+                                Play(AddressOf board.Cat2Val1.PerformClick, Answer("Bryant"), Press("OK"))
+                                answered = Jeopardy_2._0.My.MyProject.Forms.C2V1
+                                board.Button1.PerformClick()
+                            End Sub))
                     End Sub
                 timer.Start()
                 Jeopardy_2._0.My.MyProject.Application.Run({})
@@ -25,6 +32,8 @@ Public Class BoardTests
 
         Assert.True(program.Join(30000), "the program did not end when its board closed")
         Assert.True(shown, "the board was not the program's shown main form")
+        ' Under Mono, a dialog that showed a message box and is left to its finalizer crashes the exit.
+        Assert.True(answered.IsDisposed, "the answered dialog was not disposed when the program ended")
     End Sub
 
     <Fact>
