@@ -8,13 +8,13 @@ Public Class C1V1
         SecondNum = CDbl(Form1.Label4.Text)
         Dim Title As String = "A&S Jeopardy"
         Dim Win As String = "You Win $$$" ' Define message.
-        Dim Loose As String = "BOO You Lose!!!" ' Define message.
+        Dim Lose As String = "BOO You Lose!!!" ' Define message.
         If TextBox1.Text = "Alex" Then
             MsgBox(Win, , Title)
             ' The Double sum is written back as text, e.g. 100 + 250 gives "350".
             Form1.Label4.Text = FirstNum + SecondNum
         Else
-            MsgBox(Loose, , Title)
+            MsgBox(Lose, , Title)
         End If
         Form1.Label5.Text = "Select a question to answer."
         Me.Close()

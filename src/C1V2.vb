@@ -8,13 +8,13 @@ Public Class C1V2
         SecondNum = CDbl(Form1.Label4.Text)
         Dim Title As String = "A&S Jeopardy"
         Dim Win As String = "You Win $$$" ' Define message.
-        Dim Loose As String = "BOO You Lose!!!" ' Define message.
+        Dim Lose As String = "BOO You Lose!!!" ' Define message.
         ' Only this exact text scores; extra spaces count as a loss.
         If TextBox1.Text = "Alex and Sam" Then
             MsgBox(Win, , Title)
             Form1.Label4.Text = FirstNum + SecondNum
         Else
-            MsgBox(Loose, , Title)
+            MsgBox(Lose, , Title)
         End If
         ' Board prompt resets on win and loss alike.
         Form1.Label5.Text = "Select a question to answer."
