@@ -6,14 +6,14 @@ Public Class C3V1
         ' Label4 must hold numeric text even for a wrong answer, because it is converted before
         ' the answer is checked.
         SecondNum = Form1.Label4.Text
-        Dim Message As String = "You Win $$$"
-        Dim Message2 As String = "BOO You Lose!!!"
+        Dim winMsg As String = "You Win $$$"
+        Dim loseMsg As String = "BOO You Lose!!!"
         If TextBox1.Text = "Dark Magician" Then
-            MsgBox(Message, , "C&B Jeopardy")
+            MsgBox(winMsg, , "C&B Jeopardy")
             ' The score is written back as text, so a score of "300" plus 100 shows "400".
             Form1.Label4.Text = FirstNum + SecondNum
         Else
-            MsgBox(Message2, , "C&B Jeopardy")
+            MsgBox(loseMsg, , "C&B Jeopardy")
         End If
         Form1.Label5.Text = "Select a question to answer."
         Me.Close()

@@ -4,14 +4,14 @@ Public Class C3V2
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         FirstNum = "200"
         SecondNum = Form1.Label4.Text
-        Dim Message As String = "You Win $$$"
-        Dim Message2 As String = "BOO You Lose"
+        Dim winMsg As String = "You Win $$$"
+        Dim loseMsg As String = "BOO You Lose"
         ' Only this exact text counts, so "2,500" or an answer with extra spaces is marked wrong.
         If TextBox1.Text = "2500" Then
-            MsgBox(Message, , "C&B Jeopardy")
+            MsgBox(winMsg, , "C&B Jeopardy")
             Form1.Label4.Text = FirstNum + SecondNum
         Else
-            MsgBox(Message2, , "C&B Jeopardy")
+            MsgBox(loseMsg, , "C&B Jeopardy")
         End If
         ' The prompt is reset after both outcomes so the board asks for the next question.
         Form1.Label5.Text = "Select a question to answer."
